@@ -1,0 +1,95 @@
+Public Class FrmHelp3
+
+    ''' <summary>
+    ''' Runs only once per instance, because the return button hides the form instead of closing it.
+    ''' The text tips stay shown until a menu item picks a picture.
+    ''' </summary>
+    Private Sub FrmHelp3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        PicHelp.Visible = False
+        Label1.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Runs every time the window regains focus, not just once, so the colours and menu labels
+    ''' follow the current value of moltiplicazione whenever the help is reopened.
+    ''' </summary>
+    Private Sub FrmHelp3_activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If moltiplicazione Then
+            Form.ActiveForm.Text = "SOS Calcolo - MOLTIPLICAZIONE"
+            Form.ActiveForm.BackColor = Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(178, Byte), Integer), CType(CType(170, Byte), Integer))
+            MenuStrip1.BackColor = Color.FromArgb(CType(CType(124, Byte), Integer), CType(CType(234, Byte), Integer), CType(CType(224, Byte), Integer))
+            BtnTorna.BackColor = Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(131, Byte), Integer), CType(CType(126, Byte), Integer))
+            X10X100X1000ToolStripMenuItem.Text = "x10, x100, x1000"
+            TrucchettiZEROCINQUEToolStripMenuItem.Text = "Trucchetti ZERO - CINQUE"
+            FattoriDecimaliToolStripMenuItem.Text = "Fattori decimali"
+            MoltiplicazioniSpecialiToolStripMenuItem.Text = "Moltiplicazioni speciali"
+            ' Only multiplication has a distributive-property tip, so this item is hidden in
+            ' division mode.
+            ProprietàDistributivaToolStripMenuItem.Visible = True
+        Else
+            Form.ActiveForm.Text = "SOS Calcolo - DIVISIONE"
+            Form.ActiveForm.BackColor = Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(0, Byte), Integer))
+            MenuStrip1.BackColor = Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(75, Byte), Integer))
+            BtnTorna.BackColor = Color.FromArgb(CType(CType(218, Byte), Integer), CType(CType(165, Byte), Integer), CType(CType(32, Byte), Integer))
+            X10X100X1000ToolStripMenuItem.Text = ":10, :100, :1000"
+            TrucchettiZEROCINQUEToolStripMenuItem.Text = "Trucchi  con gli ZERI"
+            FattoriDecimaliToolStripMenuItem.Text = "Divisioni speciali"
+            MoltiplicazioniSpecialiToolStripMenuItem.Text = "Divisioni decimali"
+            ProprietàDistributivaToolStripMenuItem.Visible = False
+        End If
+    End Sub
+    Private Sub BtnTorna_Click(sender As Object, e As EventArgs) Handles BtnTorna.Click
+        ' Hiding keeps this instance and its state, so the last chosen picture is still shown when
+        ' the window is opened again.
+        Me.Hide()
+    End Sub
+
+    Private Sub X10X100X1000ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles X10X100X1000ToolStripMenuItem.Click
+        If moltiplicazione Then
+            PicHelp.Image = My.Resources.SOSmoltiplicazione_10
+        Else
+            PicHelp.Image = My.Resources.SOSdivisione_1
+        End If
+        ' The label lies inside the picture's area, so only one of them is made visible at a time.
+        PicHelp.Visible = True
+        Label1.Visible = False
+    End Sub
+
+    Private Sub TrucchettiZEROCINQUEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TrucchettiZEROCINQUEToolStripMenuItem.Click
+        If moltiplicazione Then
+            PicHelp.Image = My.Resources.SOSmoltiplicazione_2
+        Else
+            PicHelp.Image = My.Resources.SOSdivisione_2
+        End If
+        PicHelp.Visible = True
+        Label1.Visible = False
+    End Sub
+
+    Private Sub FattoriDecimaliToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FattoriDecimaliToolStripMenuItem.Click
+        If moltiplicazione Then
+            PicHelp.Image = My.Resources.SOSmoltiplicazione_5
+        Else
+            PicHelp.Image = My.Resources.SOSdivisione_3
+        End If
+        PicHelp.Visible = True
+        Label1.Visible = False
+    End Sub
+
+    Private Sub MoltiplicazioniSpecialiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MoltiplicazioniSpecialiToolStripMenuItem.Click
+        If moltiplicazione Then
+            PicHelp.Image = My.Resources.SOSmoltiplicazione_4
+        Else
+            PicHelp.Image = My.Resources.SOSdivisione_4
+        End If
+
+        PicHelp.Visible = True
+        Label1.Visible = False
+    End Sub
+
+    Private Sub ProprietàDistributivaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProprietàDistributivaToolStripMenuItem.Click
+        ' This handler has no division branch, because Activated hides the item in division mode.
+        PicHelp.Image = My.Resources.SOSmoltiplicazione_3
+        PicHelp.Visible = True
+        Label1.Visible = False
+    End Sub
+End Class
