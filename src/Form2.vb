@@ -555,7 +555,7 @@ Public Class Form2
                         LblGrazie.Visible = True
                         ' Each correction shows as many decimals as that question used. For
                         ' example, tipo 3 with sottotipo 5 asks with 0.999 and shows N3.
-                        If tipo = 1 Then
+                        If tipo = 1 And sottotipo = 1 Then
                             MessageBox.Show(
                                 $"Peccato! Hai fatto un errore! La risposta corretta è {risultatodecimale:N1}",
         "Errore",
@@ -563,7 +563,7 @@ Public Class Form2
         MessageBoxIcon.Error
     )
                         End If
-                        If tipo = 2 Then
+                        If tipo = 2 Or (tipo = 1 And (sottotipo = 2 Or sottotipo = 3)) Then
                             MessageBox.Show(
                                 $"Peccato! Hai fatto un errore! La risposta corretta è {risultatodecimale:N2}",
         "Errore",
@@ -587,7 +587,7 @@ Public Class Form2
         MessageBoxIcon.Error
     )
                         End If
-                        If tipo = 3 And sottotipo = 5 Then
+                        If (tipo = 3 And sottotipo = 5) Or (tipo = 1 And sottotipo > 3) Then
                             MessageBox.Show(
                                 $"Peccato! Hai fatto un errore! La risposta corretta è {risultatodecimale:N3}",
         "Errore",
