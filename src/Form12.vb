@@ -663,7 +663,7 @@ Public Class Form12
             DisattivaSuoniToolStripMenuItem.Text = ("Attiva suoni")
         Else
             suoni = True
-            DisattivaSuoniToolStripMenuItem.Text = ("Riattiva suoni")
+            DisattivaSuoniToolStripMenuItem.Text = ("Disattiva suoni")
         End If
     End Sub
     Private Sub Form_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
