@@ -51,9 +51,9 @@ Public Class FrmHelp2
     End Sub
 
     Private Sub BtnTorna_Click(sender As Object, e As EventArgs) Handles BtnTorna.Click
-        ' Hiding keeps this instance, so Load does not run again and the last lesson picture stays
-        ' on screen when the form is reopened.
-        Me.Hide()
+        ' Setting DialogResult ends ShowDialog and keeps this instance; Load runs again when it is
+        ' reopened, so the text tips are shown until a lesson is picked.
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub LaCifraCheCambiaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LaCifraCheCambiaToolStripMenuItem.Click

@@ -1,7 +1,7 @@
 Public Class FrmHelp3
 
     ''' <summary>
-    ''' Runs only once per instance, because the return button hides the form instead of closing it.
+    ''' Runs each time the window is shown again, since the return button only ends ShowDialog.
     ''' The text tips stay shown until a menu item picks a picture.
     ''' </summary>
     Private Sub FrmHelp3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -39,9 +39,9 @@ Public Class FrmHelp3
         End If
     End Sub
     Private Sub BtnTorna_Click(sender As Object, e As EventArgs) Handles BtnTorna.Click
-        ' Hiding keeps this instance and its state, so the last chosen picture is still shown when
-        ' the window is opened again.
-        Me.Hide()
+        ' Setting DialogResult ends ShowDialog and keeps this instance; Load runs again when the
+        ' window is opened again, so the text tips come back until a picture is chosen.
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub X10X100X1000ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles X10X100X1000ToolStripMenuItem.Click

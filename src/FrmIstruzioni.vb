@@ -1,7 +1,7 @@
 Public Class FrmIstruzioni
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Hides instead of closing, so this form stays undisposed for reuse.
-        Me.Hide()
+        ' Setting DialogResult ends ShowDialog and gives the caller back its input; this form stays undisposed for reuse.
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 End Class

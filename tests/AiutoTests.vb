@@ -20,6 +20,7 @@ Public Class AiutoTests
                                   Controllo(Of Button)(h, "BtnTorna").PerformClick()
                               End Sub)
         Assert.False(visti.Single().Visible)
+        Assert.True(gioco.Enabled)
         Return visti.Single()
     End Function
 

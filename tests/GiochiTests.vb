@@ -136,6 +136,7 @@ Public Class GiochiTests
                    Assert.IsType(curiosita, visti.Single())
                    Assert.False(visti.Single().Visible)
                    Assert.True(f.Visible)
+                   Assert.True(f.Enabled)
                End Sub)
     End Sub
 End Class

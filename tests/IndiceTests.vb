@@ -61,6 +61,7 @@ Public Class IndiceTests
                    Assert.IsType(Of FrmIstruzioni)(visti.Single())
                    Assert.False(Forma("FrmIstruzioni").Visible)
                    Assert.True(indice.Visible)
+                   Assert.True(indice.Enabled)
                End Sub)
     End Sub
 
