@@ -348,7 +348,7 @@ Public Class Form12
                         ' literal 0.5, so the comparison is exact. Sottotipo 4 and 5 divide it
                         ' again by ten (0.02-0.09). Every quotient is whole (numerobase5, times 10
                         ' or 100), though the Double result may carry a tiny rounding error that
-                        ' the check's 0.01 tolerance absorbs.
+                        ' the check's tolerance of half a thousandth absorbs.
                         Do
                             divisoredecimale = sorteggio.Next(2, 10) / 10
                         Loop While divisoredecimale = 0.5
@@ -446,9 +446,9 @@ Public Class Form12
                         MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
                 Case 3
-                    ' A tolerance of 0.01 absorbs Double rounding. For a three-decimal quotient
-                    ' like 0.345, any answer strictly between 0.335 and 0.355 is accepted.
-                    If Math.Abs(risposta - risultatodecimale) < 0.01 Then
+                    ' A tolerance of half a thousandth absorbs Double rounding and still tells
+                    ' apart three-decimal quotients like 0.345 and 0.346.
+                    If Math.Abs(risposta - risultatodecimale) < 0.0005 Then
                         punti += 1
                         LblPunti.Text = String.Format("Punti: {0}", punti)
                         If suoni Then PlayVictorySound()

@@ -530,8 +530,9 @@ Public Class Form2
                     End If
                 Case Is = 3
                     ' The tolerance absorbs Double rounding: 0.1 + 0.2 gives 0.30000000000000004,
-                    ' not 0.3.
-                    If Math.Abs(risposta - risultatodecimale) < 0.01 Then
+                    ' not 0.3. It stays below half a thousandth, as results have up to three
+                    ' decimals.
+                    If Math.Abs(risposta - risultatodecimale) < 0.0005 Then
                         punti += 1
                         LblPunti.Text = $"Punti: {punti}"
                         If suoni Then PlayVictorySound()
@@ -542,6 +543,9 @@ Public Class Form2
                         LblGrazie.Font = New Font(LblGrazie.Font.FontFamily, 32, FontStyle.Bold)
                         LblGrazie.Text = "E vai! Dino ti fa i complimenti!"
                         LblGrazie.Visible = True
+                        Lblsotto.Font = New Font(LblGrazie.Font.FontFamily, 32, FontStyle.Bold)
+                        Lblsotto.Text = "E vai! Dino ti fa i complimenti!"
+                        Lblsotto.Visible = True
                     Else
                         errori += 1
                         LblErrori.Text = $"Errori: {errori}"
@@ -553,6 +557,9 @@ Public Class Form2
                         LblGrazie.Font = New Font(LblGrazie.Font.FontFamily, 30, FontStyle.Bold)
                         LblGrazie.Text = "Ahi Ahi! Stego ci è rimasto male!"
                         LblGrazie.Visible = True
+                        Lblsotto.Font = New Font(LblGrazie.Font.FontFamily, 30, FontStyle.Bold)
+                        Lblsotto.Text = "Ahi Ahi! Stego ci è rimasto male!"
+                        Lblsotto.Visible = True
                         ' Each correction shows as many decimals as that question used. For
                         ' example, tipo 3 with sottotipo 5 asks with 0.999 and shows N3.
                         If tipo = 1 And sottotipo = 1 Then

@@ -542,8 +542,9 @@ Public Class Form6
                     End If
                 Case 3
                     ' An absolute tolerance absorbs binary floating-point error in subtractions
-                    ' such as 7.482 - 0.02. Every result here has at most three decimals.
-                    If Math.Abs(risposta - risultatodecimale) < 0.001 Then
+                    ' such as 7.482 - 0.02. Every result here has at most three decimals, so it
+                    ' stays below half a thousandth.
+                    If Math.Abs(risposta - risultatodecimale) < 0.0005 Then
                         punti += 1
                         LblPunti.Text = String.Format("Punti: {0}", punti)
                         If suoni = True Then
@@ -555,6 +556,9 @@ Public Class Form6
                         LblGrazie.Font = New Font(LblGrazie.Font.FontFamily, 29, FontStyle.Bold)
                         LblGrazie.Text = "Esatto! TomRex si congratula con te! "
                         LblGrazie.Visible = True
+                        Lblsotto.Font = New Font(LblGrazie.Font.FontFamily, 29, FontStyle.Bold)
+                        Lblsotto.Text = "Esatto! TomRex si congratula con te! "
+                        Lblsotto.Visible = True
                     Else
                         errori += 1
                         LblErrori.Text = String.Format("Errori: {0}", errori)
@@ -567,6 +571,9 @@ Public Class Form6
                         LblGrazie.Font = New Font(LblGrazie.Font.FontFamily, 29, FontStyle.Bold)
                         LblGrazie.Text = "Ahi Ahi! TedRex non è molto felice..."
                         LblGrazie.Visible = True
+                        Lblsotto.Font = New Font(LblGrazie.Font.FontFamily, 29, FontStyle.Bold)
+                        Lblsotto.Text = "Ahi Ahi! TedRex non è molto felice..."
+                        Lblsotto.Visible = True
                         ' Each message uses the number of decimals the question's result can have.
                         If tipo = 1 Then
                             MessageBox.Show(String.Format("Peccato! Hai fatto un errore! La risposta corretta è {0:N3}", risultatodecimale), "Errore", MessageBoxButtons.OK, MessageBoxIcon.Error)

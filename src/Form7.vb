@@ -307,7 +307,7 @@ Public Class Form7
             End If
             Dim giusto As Boolean
             If livellogioco = 3 Then
-                giusto = Math.Abs(risposta - risultatodecimale) < 0.001
+                giusto = Math.Abs(risposta - risultatodecimale) < 0.0005
             Else
                 giusto = (BoxRisultato.Text = risultato)
             End If

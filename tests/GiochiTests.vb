@@ -22,12 +22,15 @@ Public Class GiochiTests
                    Assert.Empty(RispondiGiusto(f))
                    Assert.Equal("Punti: 1", Testo(f, "LblPunti"))
                    Assert.True(Controllo(Of PictureBox)(f, "PicEsito").Visible)
+                   Assert.True(Controllo(Of Label)(f, "LblGrazie").Visible)
                    Assert.True(Voce(f, "LivelliDiGiocoToolStripMenuItem").Enabled)
 
                    Via(f)
                    Dim giusto = Calcola(Testo(f, "LblCalcolo"))
-                   Dim testi = Invio(f, Scrivi(giusto + 1))
+                   ' With decimals, an answer off by one thousandth is wrong too.
+                   Dim testi = Invio(f, Scrivi(giusto + If(livello = 3, 0.001, 1)))
                    Assert.Equal("Errori: 1", Testo(f, "LblErrori"))
+                   Assert.True(Controllo(Of Label)(f, "LblGrazie").Visible)
                    Assert.Equal("Punti: 1", Testo(f, "LblPunti"))
                    Assert.StartsWith(Sbagliato, testi.Single())
                    Assert.Equal(giusto, Numero(testi.Single().Substring(Sbagliato.Length)), 3)
