@@ -474,10 +474,10 @@ Public Class Form2
             Dim risult As String = BoxRisultato.Text
             ' Dots are removed so a grouped answer such as "12.345" is read as 12345. The decimal
             ' prompts write the decimal mark as a comma ("0,1").
-            Dim foto As String = risult.Replace(".", "")
+            Dim testosenzapunto As String = risult.Replace(".", "")
 
             ' Provo a convertire la stringa nella variabile
-            If Double.TryParse(foto, risposta) Then
+            If Double.TryParse(testosenzapunto, risposta) Then
 
             Else
 
