@@ -16,9 +16,9 @@ Public Class FrmHelp3
     Private Sub FrmHelp3_activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         If moltiplicazione Then
             Form.ActiveForm.Text = "SOS Calcolo - MOLTIPLICAZIONE"
-            Form.ActiveForm.BackColor = Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(178, Byte), Integer), CType(CType(170, Byte), Integer))
-            MenuStrip1.BackColor = Color.FromArgb(CType(CType(124, Byte), Integer), CType(CType(234, Byte), Integer), CType(CType(224, Byte), Integer))
-            BtnTorna.BackColor = Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(131, Byte), Integer), CType(CType(126, Byte), Integer))
+            Form.ActiveForm.BackColor = Color.FromArgb(32, 178, 170)
+            MenuStrip1.BackColor = Color.FromArgb(124, 234, 224)
+            BtnTorna.BackColor = Color.FromArgb(23, 131, 126)
             X10X100X1000ToolStripMenuItem.Text = "x10, x100, x1000"
             TrucchettiZEROCINQUEToolStripMenuItem.Text = "Trucchetti ZERO - CINQUE"
             FattoriDecimaliToolStripMenuItem.Text = "Fattori decimali"
@@ -28,9 +28,9 @@ Public Class FrmHelp3
             ProprietàDistributivaToolStripMenuItem.Visible = True
         Else
             Form.ActiveForm.Text = "SOS Calcolo - DIVISIONE"
-            Form.ActiveForm.BackColor = Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(0, Byte), Integer))
-            MenuStrip1.BackColor = Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(75, Byte), Integer))
-            BtnTorna.BackColor = Color.FromArgb(CType(CType(218, Byte), Integer), CType(CType(165, Byte), Integer), CType(CType(32, Byte), Integer))
+            Form.ActiveForm.BackColor = Color.FromArgb(255, 215, 0)
+            MenuStrip1.BackColor = Color.FromArgb(255, 243, 75)
+            BtnTorna.BackColor = Color.FromArgb(218, 165, 32)
             X10X100X1000ToolStripMenuItem.Text = ":10, :100, :1000"
             TrucchettiZEROCINQUEToolStripMenuItem.Text = "Trucchi  con gli ZERI"
             FattoriDecimaliToolStripMenuItem.Text = "Divisioni speciali"
